@@ -109,7 +109,14 @@ Public Class VBForm
     End Sub
 
     Private Sub btnGenerate_Click(sender As Object, e As EventArgs) Handles btnGenerate.Click
-
+        ' Kept across clicks, so two quick clicks give different passwords.
+        Static rnd As New Random()
+        Dim chars As String = "ABCDEFGHIJKLMNOPQRSTUVWXYZabcdefghijklmnopqrstuvwxyz0123456789!@#$%^&*?"
+        Dim pass As String = ""
+        For i As Integer = 1 To 12
+            pass += chars(rnd.Next(chars.Length))
+        Next
+        TextBox1.Text = pass
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lklCopyright.LinkClicked
