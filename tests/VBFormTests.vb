@@ -1,5 +1,3 @@
-Imports System.IO
-
 ' The form is driven as a user drives it: one test at a time, each message box closed from a timer.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
