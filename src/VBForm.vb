@@ -23,11 +23,11 @@ Public Class VBForm
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles txtVal2.TextChanged
+    Private Sub txtVal2_TextChanged(sender As Object, e As EventArgs) Handles txtVal2.TextChanged
 
     End Sub
 
-    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles lblEqual.Click
+    Private Sub lblEqual_Click(sender As Object, e As EventArgs) Handles lblEqual.Click
 
     End Sub
 
@@ -104,7 +104,7 @@ Public Class VBForm
 
     End Sub
 
-    Private Sub Label1_Click_2(sender As Object, e As EventArgs) Handles lblGrade.Click
+    Private Sub lblGrade_Click(sender As Object, e As EventArgs) Handles lblGrade.Click
 
     End Sub
 
@@ -119,7 +119,7 @@ Public Class VBForm
         TextBox1.Text = pass
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lklCopyright.LinkClicked
+    Private Sub lklCopyright_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lklCopyright.LinkClicked
         System.Diagnostics.Process.Start("https://github.com/jordanvale-dev")
     End Sub
 
