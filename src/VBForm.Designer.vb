@@ -36,7 +36,7 @@ Partial Class VBForm
         Me.txtAnswer = New System.Windows.Forms.TextBox()
         Me.btnMul = New System.Windows.Forms.Button()
         Me.btnDiv = New System.Windows.Forms.Button()
-        Me.txtUserInfo = New System.Windows.Forms.Label()
+        Me.lblUserInfo = New System.Windows.Forms.Label()
         Me.lblGrade = New System.Windows.Forms.Label()
         Me.txtGrade = New System.Windows.Forms.TextBox()
         Me.lblSection = New System.Windows.Forms.Label()
@@ -166,15 +166,15 @@ Partial Class VBForm
         Me.btnDiv.Text = "&/"
         Me.btnDiv.UseVisualStyleBackColor = True
         '
-        'txtUserInfo
+        'lblUserInfo
         '
-        Me.txtUserInfo.AutoSize = True
-        Me.txtUserInfo.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!)
-        Me.txtUserInfo.Location = New System.Drawing.Point(55, 5)
-        Me.txtUserInfo.Name = "txtUserInfo"
-        Me.txtUserInfo.Size = New System.Drawing.Size(170, 20)
-        Me.txtUserInfo.TabIndex = 18
-        Me.txtUserInfo.Text = "USER INFORMATION"
+        Me.lblUserInfo.AutoSize = True
+        Me.lblUserInfo.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!)
+        Me.lblUserInfo.Location = New System.Drawing.Point(55, 5)
+        Me.lblUserInfo.Name = "lblUserInfo"
+        Me.lblUserInfo.Size = New System.Drawing.Size(170, 20)
+        Me.lblUserInfo.TabIndex = 18
+        Me.lblUserInfo.Text = "USER INFORMATION"
         '
         'lblGrade
         '
@@ -269,7 +269,7 @@ Partial Class VBForm
         Me.Controls.Add(Me.lblSection)
         Me.Controls.Add(Me.txtGrade)
         Me.Controls.Add(Me.lblGrade)
-        Me.Controls.Add(Me.txtUserInfo)
+        Me.Controls.Add(Me.lblUserInfo)
         Me.Controls.Add(Me.btnDiv)
         Me.Controls.Add(Me.btnMul)
         Me.Controls.Add(Me.txtAnswer)
@@ -305,7 +305,7 @@ Partial Class VBForm
     Friend WithEvents txtAnswer As TextBox
     Friend WithEvents btnMul As Button
     Friend WithEvents btnDiv As Button
-    Friend WithEvents txtUserInfo As Label
+    Friend WithEvents lblUserInfo As Label
     Friend WithEvents lblGrade As Label
     Friend WithEvents txtGrade As TextBox
     Friend WithEvents lblSection As Label

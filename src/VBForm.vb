@@ -100,7 +100,7 @@ Public Class VBForm
 
     End Sub
 
-    Private Sub Label1_Click_1(sender As Object, e As EventArgs) Handles txtUserInfo.Click
+    Private Sub lblUserInfo_Click(sender As Object, e As EventArgs) Handles lblUserInfo.Click
 
     End Sub
 
