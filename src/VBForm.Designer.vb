@@ -44,7 +44,7 @@ Partial Class VBForm
         Me.lblBasicCalculator = New System.Windows.Forms.Label()
         Me.lblPasswordGen = New System.Windows.Forms.Label()
         Me.btnGenerate = New System.Windows.Forms.Button()
-        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.txtPassword = New System.Windows.Forms.TextBox()
         Me.lklCopyright = New System.Windows.Forms.LinkLabel()
         Me.SuspendLayout()
         '
@@ -237,12 +237,12 @@ Partial Class VBForm
         Me.btnGenerate.Text = "Generate!"
         Me.btnGenerate.UseVisualStyleBackColor = True
         '
-        'TextBox1
+        'txtPassword
         '
-        Me.TextBox1.Location = New System.Drawing.Point(91, 225)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(180, 20)
-        Me.TextBox1.TabIndex = 26
+        Me.txtPassword.Location = New System.Drawing.Point(91, 225)
+        Me.txtPassword.Name = "txtPassword"
+        Me.txtPassword.Size = New System.Drawing.Size(180, 20)
+        Me.txtPassword.TabIndex = 26
         '
         'lklCopyright
         '
@@ -261,7 +261,7 @@ Partial Class VBForm
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(284, 311)
         Me.Controls.Add(Me.lklCopyright)
-        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.txtPassword)
         Me.Controls.Add(Me.btnGenerate)
         Me.Controls.Add(Me.lblPasswordGen)
         Me.Controls.Add(Me.lblBasicCalculator)
@@ -313,6 +313,6 @@ Partial Class VBForm
     Friend WithEvents lblBasicCalculator As Label
     Friend WithEvents lblPasswordGen As Label
     Friend WithEvents btnGenerate As Button
-    Friend WithEvents TextBox1 As TextBox
+    Friend WithEvents txtPassword As TextBox
     Friend WithEvents lklCopyright As LinkLabel
 End Class

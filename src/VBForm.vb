@@ -116,7 +116,7 @@ Public Class VBForm
         For i As Integer = 1 To 12
             pass += chars(rnd.Next(chars.Length))
         Next
-        TextBox1.Text = pass
+        txtPassword.Text = pass
     End Sub
 
     Private Sub lklCopyright_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lklCopyright.LinkClicked

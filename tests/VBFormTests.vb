@@ -94,9 +94,9 @@ Public Class VBFormTests
     Public Sub Generate_GivesNewTwelveCharacterPasswords()
         Using form = Opened()
             form.btnGenerate.PerformClick()
-            Dim first = form.TextBox1.Text
+            Dim first = form.txtPassword.Text
             form.btnGenerate.PerformClick()
-            Dim second = form.TextBox1.Text
+            Dim second = form.txtPassword.Text
             Assert.NotEqual(first, second)
             For Each pass In {first, second}
                 Assert.Matches("^[A-Za-z0-9!@#$%^&*?]{12}$", pass)
