@@ -41,8 +41,8 @@ Public Class VBForm
             Dim Val2 As Integer = txtVal2.Text
             ' A sum outside Integer range throws OverflowException and shows the general error
             ' message.
-            Dim resi As Integer = Val1 + Val2
-            txtAnswer.Text = resi
+            Dim result As Integer = Val1 + Val2
+            txtAnswer.Text = result
         Catch ex As InvalidCastException
             MessageBox.Show("Value 1 and Value 2 only accepts numbers.", "Error Code: UNKNOWN_VALUE")
             Console.WriteLine("An error occured: UNKNOWN_VALUE")
@@ -55,8 +55,8 @@ Public Class VBForm
         Try
             Dim Val1 As Integer = txtVal1.Text
             Dim Val2 As Integer = txtVal2.Text
-            Dim resi As Integer = Val1 - Val2
-            txtAnswer.Text = resi
+            Dim result As Integer = Val1 - Val2
+            txtAnswer.Text = result
         Catch ex As InvalidCastException
             MessageBox.Show("Value 1 and Value 2 only accepts numbers.", "Error Code: UNKNOWN_VALUE")
             Console.WriteLine("An error occured: UNKNOWN_VALUE")
@@ -70,8 +70,8 @@ Public Class VBForm
             Dim Val1 As Integer = txtVal1.Text
             Dim Val2 As Integer = txtVal2.Text
             ' Products overflow sooner, since 50000 x 50000 is already past Integer range.
-            Dim resi As Integer = Val1 * Val2
-            txtAnswer.Text = resi
+            Dim result As Integer = Val1 * Val2
+            txtAnswer.Text = result
         Catch ex As InvalidCastException
             MessageBox.Show("Value 1 and Value 2 only accepts numbers.", "Error Code: UNKNOWN_VALUE")
             Console.WriteLine("An error occured: UNKNOWN_VALUE")
@@ -86,8 +86,8 @@ Public Class VBForm
             Dim Val2 As Integer = txtVal2.Text
             ' "/" always divides as Double, so 7 / 2 gives 3.5. Dividing by zero throws nothing
             ' here: 5 / 0 shows Infinity and 0 / 0 shows NaN.
-            Dim resi As Double = Val1 / Val2
-            txtAnswer.Text = resi
+            Dim result As Double = Val1 / Val2
+            txtAnswer.Text = result
         Catch ex As InvalidCastException
             MessageBox.Show("Value 1 and Value 2 only accepts numbers.", "Error Code: UNKNOWN_VALUE")
             Console.WriteLine("An error occured: NO_NUMBERS_FOUND")
