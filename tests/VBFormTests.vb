@@ -35,7 +35,7 @@ Public Class VBFormTests
     <Fact>
     Public Sub OK_LogsUserInformation()
         Dim out As New StringWriter()
-        Dim console0 = Console.Out
+        Dim originalOut = Console.Out
         Console.SetOut(out)
         Try
             Using form = Opened()
@@ -45,7 +45,7 @@ Public Class VBFormTests
                 Assert.Equal({"User information has been logged."}, Boxes(AddressOf form.btnOK.PerformClick))
             End Using
         Finally
-            Console.SetOut(console0)
+            Console.SetOut(originalOut)
         End Try
         Assert.Contains("Name: Ana, Grade & Section: 10 - Rizal", out.ToString())
     End Sub
